@@ -47,7 +47,7 @@ Partial Public Class Form1
         loading = True
         Try
 
-            cn = New SqlCeConnection("Data Source=" & ApplicationLocation() & "\Ewallet.sdf;password=y70@Hg4D")
+            cn = New SqlCeConnection("Data Source=" & ApplicationLocation() & "\Ewallet.sdf;password=YOUR_DB_PASSWORD")
             cmd.Parameters.Clear()
             cmd.CommandText = "SELECT * FROM Category"
             cmd.Connection = cn
@@ -104,7 +104,7 @@ Partial Public Class Form1
 #Region "load database on FORM load"
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        cn = New SqlCeConnection("Data Source= " & ApplicationLocation() & "\Ewallet.sdf;password=y70@Hg4D")
+        cn = New SqlCeConnection("Data Source= " & ApplicationLocation() & "\Ewallet.sdf;password=YOUR_DB_PASSWORD")
         cn.Open()
         Dim strSQL As String
         strSQL = "SELECT * FROM Login"
@@ -159,7 +159,7 @@ Partial Public Class Form1
 
     Private Sub btnCat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCat.Click
         If txtCatName.Text <> "" Then
-            cn = New SqlCeConnection("Data Source= " & ApplicationLocation() & "\Ewallet.sdf;password=y70@Hg4D")
+            cn = New SqlCeConnection("Data Source= " & ApplicationLocation() & "\Ewallet.sdf;password=YOUR_DB_PASSWORD")
             cn.Open()
             Dim sqlStr, strAdd As String
             sqlStr = "SELECT * FROM Category where Category_name=@name"
@@ -212,7 +212,7 @@ Partial Public Class Form1
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
         If Not loading Then
             If Convert.ToInt32(ComboBox1.SelectedValue) > 0 Then
-                cn = New SqlCeConnection("Data Source= " & ApplicationLocation() & "\Ewallet.sdf;password=y70@Hg4D")
+                cn = New SqlCeConnection("Data Source= " & ApplicationLocation() & "\Ewallet.sdf;password=YOUR_DB_PASSWORD")
                 cn.Open()
 
                 Dim catnames, sqlStr As String
@@ -235,7 +235,7 @@ Partial Public Class Form1
     Private Sub btnEditCat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEditCat.Click
         Dim strUp, sqlStr As String
         If txtEditCat.Text <> "" Then
-            cn = New SqlCeConnection("Data Source= " & ApplicationLocation() & "\Ewallet.sdf;password=y70@Hg4D")
+            cn = New SqlCeConnection("Data Source= " & ApplicationLocation() & "\Ewallet.sdf;password=YOUR_DB_PASSWORD")
             cn.Open()
             sqlStr = "SELECT * FROM Category where Category_name=@name"
             cmd = New SqlCeCommand(sqlStr, cn)
@@ -281,7 +281,7 @@ Partial Public Class Form1
     Private Sub fillCategory()
         Dim strDisplay As String
         Dim Itemx As New ListViewItem
-        cn = New SqlCeConnection("Data Source= " & ApplicationLocation() & "\Ewallet.sdf;password=y70@Hg4D")
+        cn = New SqlCeConnection("Data Source= " & ApplicationLocation() & "\Ewallet.sdf;password=YOUR_DB_PASSWORD")
         cn.Open()
         strDisplay = "SELECT category_id, category_name FROM Category"
         Dim command As New SqlCeCommand(strDisplay, cn)
@@ -318,7 +318,7 @@ Partial Public Class Form1
                 Case DialogResult.Yes
                     For Each lvi As ListViewItem In lstCategory.Items
                         If lvi.Checked = True Then
-                            cn = New SqlCeConnection("Data Source= " & ApplicationLocation() & "\Ewallet.sdf;password=y70@Hg4D")
+                            cn = New SqlCeConnection("Data Source= " & ApplicationLocation() & "\Ewallet.sdf;password=YOUR_DB_PASSWORD")
                             cn.Open()
                             Dim sqlStr1, sqlStr2 As String
 
@@ -463,7 +463,7 @@ Partial Public Class Form1
             MessageBox.Show("If category is blank, go to Settings & create a category before you continue.", "Select Category", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
             StatusBar1.Text = "Select Category"
         Else
-            cn = New SqlCeConnection("Data Source= " & ApplicationLocation() & "\Ewallet.sdf;password=y70@Hg4D")
+            cn = New SqlCeConnection("Data Source= " & ApplicationLocation() & "\Ewallet.sdf;password=YOUR_DB_PASSWORD")
             cn.Open()
             Dim sqlStr, strAddEntry As String
 
@@ -482,8 +482,8 @@ Partial Public Class Form1
                 cmd = New SqlCeCommand(strAddEntry, cn)
                 cmd.CommandText = strAddEntry
                 cmd.Parameters.AddWithValue("@title", txtTitle.Text)
-                cmd.Parameters.AddWithValue("@username", encode("Y78FJ60K", sqlsafe(txtUN.Text)))
-                cmd.Parameters.AddWithValue("@password", encode("Y78FJ60K", sqlsafe(txtPIN.Text)))
+                cmd.Parameters.AddWithValue("@username", encode("YOUR_KEY", sqlsafe(txtUN.Text)))
+                cmd.Parameters.AddWithValue("@password", encode("YOUR_KEY", sqlsafe(txtPIN.Text)))
                 cmd.Parameters.AddWithValue("@categoryId", cmbCat.SelectedValue)
                 cmd.Parameters.AddWithValue("@notes", txtNotes.Text)
                 Try
