@@ -402,7 +402,7 @@ Partial Public Class Form1
         If allowSpChar = True Then chkSum = chkSum + 1
 
         Do Until count = passlen
-
+            x = 0
             If Int((9 * NextRandom()) + 2) <= 2 And allowSpChar Then
                 x = (Int((spEnd - spStart + 1) * NextRandom() + spStart))
 
@@ -416,6 +416,7 @@ Partial Public Class Form1
                 x = (Int((numEnd - numStart + 1) * NextRandom() + numStart))
 
             End If
+            If x = 0 Then Continue Do
             newPass = newPass + (Chr(x))
             count = count + 1
             'if all the required characters have been selected, check if all required types have been used
