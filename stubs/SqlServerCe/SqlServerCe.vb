@@ -14,9 +14,12 @@ End Class
 
 Public Class SqlCeConnection
     Friend ReadOnly Inner As SqliteConnection
+    Friend ReadOnly Readers As New List(Of SqlCeDataReader)
 
     ' Form1 builds "Data Source= <folder>\Ewallet.sdf;password=...", where under Mono the folder
     ' reads "file:/dir" (from the assembly's CodeBase). A missing file is an error, as with the real engine.
+    ' As there, a reader left open (btnLogin_Click leaves one) must not lock out writers on other
+    ' connections: SQLite's write-ahead log gives that.
     Public Sub New(ByVal connectionString As String)
         Dim file As String = ""
         For Each part As String In connectionString.Split(";"c)
@@ -24,7 +27,7 @@ Public Class SqlCeConnection
             If pair(0).Trim().ToLowerInvariant() = "data source" Then file = pair(1).Trim()
         Next
         If file.StartsWith("file:") Then file = file.Substring(5)
-        Inner = New SqliteConnection("Data Source=" & file.Replace("\"c, "/"c) & ";FailIfMissing=True")
+        Inner = New SqliteConnection("Data Source=" & file.Replace("\"c, "/"c) & ";FailIfMissing=True;Journal Mode=Wal")
     End Sub
 
     Public Sub Open()
@@ -35,7 +38,12 @@ Public Class SqlCeConnection
         End Try
     End Sub
 
+    ' As in ADO.NET, closing the connection closes its open readers (Form1 leaves some open).
     Public Sub Close()
+        For Each reader As SqlCeDataReader In Readers
+            reader.Close()
+        Next
+        Readers.Clear()
         Inner.Close()
     End Sub
 End Class
@@ -96,7 +104,9 @@ Public Class SqlCeCommand
 
     Public Function ExecuteReader(Optional ByVal behavior As CommandBehavior = CommandBehavior.Default) As SqlCeDataReader
         Try
-            Return New SqlCeDataReader(Inner.ExecuteReader(behavior))
+            Dim reader As New SqlCeDataReader(Inner.ExecuteReader(behavior))
+            _connection.Readers.Add(reader)
+            Return reader
         Catch ex As SqliteException
             Throw New SqlCeException(ex.Message, ex)
         End Try
