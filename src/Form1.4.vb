@@ -483,8 +483,8 @@ Partial Public Class Form1
                 cmd = New SqlCeCommand(strAddEntry, cn)
                 cmd.CommandText = strAddEntry
                 cmd.Parameters.AddWithValue("@title", txtTitle.Text)
-                cmd.Parameters.AddWithValue("@username", encode("YOUR_KEY", sqlsafe(txtUN.Text)))
-                cmd.Parameters.AddWithValue("@password", encode("YOUR_KEY", sqlsafe(txtPIN.Text)))
+                cmd.Parameters.AddWithValue("@username", encode("YOUR_KEY", txtUN.Text))
+                cmd.Parameters.AddWithValue("@password", encode("YOUR_KEY", txtPIN.Text))
                 cmd.Parameters.AddWithValue("@categoryId", cmbCat.SelectedValue)
                 cmd.Parameters.AddWithValue("@notes", txtNotes.Text)
                 Try

@@ -16,7 +16,7 @@ Partial Public Class Form1
         Else
             cn = New SqlCeConnection("Data Source= " & ApplicationLocation() & "\Ewallet.sdf;password=YOUR_DB_PASSWORD")
             cn.Open()
-            Dim Query As String = "update Entry set Entry_Title='" & sqlsafe(txtUPTitle.Text) & "', Entry_Username='" & encode("YOUR_KEY", sqlsafe(txtUPUN.Text)) & "', Entry_Password='" & encode("YOUR_KEY", sqlsafe(txtUPPass.Text)) & "', Entry_Category_Id=" & cmbUPCat.SelectedValue & ", Entry_Notes='" & sqlsafe(txtUPNotes.Text) & "' where Entry_Id=" & entry_id
+            Dim Query As String = "update Entry set Entry_Title='" & sqlsafe(txtUPTitle.Text) & "', Entry_Username='" & encode("YOUR_KEY", txtUPUN.Text) & "', Entry_Password='" & encode("YOUR_KEY", txtUPPass.Text) & "', Entry_Category_Id=" & cmbUPCat.SelectedValue & ", Entry_Notes='" & sqlsafe(txtUPNotes.Text) & "' where Entry_Id=" & entry_id
             cmd = New SqlCeCommand(Query, cn)
             cmd.CommandText = Query
             Try
