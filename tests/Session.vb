@@ -3,7 +3,8 @@ Imports Mono.Data.Sqlite
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ' Runs Form1 as the program does, from the shipped empty database beside eWallet.exe. A timer
-' answers its message boxes (Yes, or OK) and its save dialog, and keeps what each box said.
+' answers its message boxes with Yes (a box with OK alone just closes) and its save dialog, and keeps
+' what each box said.
 Public NotInheritable Class Session
     Implements IDisposable
 
