@@ -13,6 +13,7 @@ Public NotInheritable Class Session
     Public ReadOnly Folder As String = Path.GetDirectoryName(New Uri(GetType(Form1).Assembly.CodeBase).LocalPath)
     Public SaveAs As String
     Private ReadOnly answerer As New Timer With {.Interval = 20}
+    Private Const Hidden As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
 
     Public Sub New(Optional ByVal fresh As Boolean = True)
         If fresh Then
@@ -30,13 +31,12 @@ Public NotInheritable Class Session
     Private Sub Answer(ByVal sender As Object, ByVal e As EventArgs)
         For Each box As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If box.GetType().Name = "MessageBoxForm" Then
-                Messages.Add(CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)))
+                Messages.Add(CStr(box.GetType().GetField("msgbox_text", Hidden).GetValue(box)))
                 box.DialogResult = DialogResult.Yes
             ElseIf box.GetType().Name = "DialogForm" Then
                 ' The save dialog: type the file's path and press its Save button.
-                Dim flags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
-                CType(GetType(FileDialog).GetField("fileNameComboBox", flags).GetValue(Form.SaveFileDialog1), ComboBox).Text = SaveAs
-                CType(GetType(FileDialog).GetField("openSaveButton", flags).GetValue(Form.SaveFileDialog1), Button).PerformClick()
+                CType(GetType(FileDialog).GetField("fileNameComboBox", Hidden).GetValue(Form.SaveFileDialog1), ComboBox).Text = SaveAs
+                CType(GetType(FileDialog).GetField("openSaveButton", Hidden).GetValue(Form.SaveFileDialog1), Button).PerformClick()
             End If
         Next
     End Sub
