@@ -179,11 +179,10 @@ Partial Public Class Form1
                 cmd.Parameters.AddWithValue("@name", txtCatName.Text)
                 Try
                     cmd.ExecuteNonQuery()
-                Catch ex As Exception
-                    MessageBox.Show(ex.Message)
-                Finally
                     MessageBox.Show("Category Created.", "Success", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
                     txtCatName.Text = ""
+                Catch ex As Exception
+                    MessageBox.Show(ex.Message)
                 End Try
             End If
             cn.Close()
@@ -254,10 +253,9 @@ Partial Public Class Form1
                 cmd.Parameters.AddWithValue("@id", ComboBox1.SelectedValue)
                 Try
                     cmd.ExecuteNonQuery()
+                    MessageBox.Show("Category Updated.", "Success", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
                 Catch ex As Exception
                     MessageBox.Show(ex.Message)
-                Finally
-                    MessageBox.Show("Category Updated.", "Success", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
                 End Try
                 pnlEditCategory.Visible = False
             End If
@@ -489,14 +487,13 @@ Partial Public Class Form1
                 cmd.Parameters.AddWithValue("@notes", txtNotes.Text)
                 Try
                     cmd.ExecuteNonQuery()
-                Catch ex As Exception
-                    MessageBox.Show(ex.Message)
-                Finally
                     MessageBox.Show("Entry Added.", "Success", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
                     txtTitle.Text = ""
                     txtUN.Text = ""
                     txtPIN.Text = ""
                     txtNotes.Text = ""
+                Catch ex As Exception
+                    MessageBox.Show(ex.Message)
                 End Try
 
             End If

@@ -21,10 +21,11 @@ Partial Public Class Form1
             cmd.CommandText = Query
             Try
                 cmd.ExecuteNonQuery()
+                MessageBox.Show("Entry Updated.", "Success", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
             Catch ex As Exception
                 MessageBox.Show(ex.Message)
-            Finally
-                MessageBox.Show("Entry Updated.", "Success", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
+                cn.Close()
+                Exit Sub
             End Try
             ShowPanel(pnlView)
             fillEntry("")
@@ -206,10 +207,11 @@ Partial Public Class Form1
             cmd.Parameters.AddWithValue("@pass", txtPass.Text)
             Try
                 cmd.ExecuteNonQuery()
+                MessageBox.Show("Password Created/Updated.", "Success", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
             Catch ex As Exception
                 MessageBox.Show(ex.Message)
-            Finally
-                MessageBox.Show("Password Created/Updated.", "Success", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
+                cn.Close()
+                Exit Sub
             End Try
 
             cn.Close()
@@ -303,10 +305,9 @@ Partial Public Class Form1
             cmd.CommandText = Query
             Try
                 cmd.ExecuteNonQuery()
+                MessageBox.Show("Password reset to eWallet123. Please change it after you login.", "Success", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
             Catch ex As Exception
                 MessageBox.Show(ex.Message)
-            Finally
-                MessageBox.Show("Password reset to eWallet123. Please change it after you login.", "Success", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
             End Try
 
             cn.Close()

@@ -91,6 +91,12 @@ Public NotInheritable Class Session
         Return Form.lstView.Items.Cast(Of ListViewItem)().Select(Function(i) String.Join("|", i.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Skip(1).Select(Function(c) c.Text))).ToList()
     End Function
 
+    ' Makes the database refuse every insert into the table, as a full one would, until the
+    ' trigger "refuse" is dropped.
+    Public Sub RefuseInserts(ByVal table As String)
+        Query("CREATE TRIGGER refuse BEFORE INSERT ON " & table & " BEGIN SELECT RAISE(ABORT, 'database full'); END")
+    End Sub
+
     ' The rows of a query on the database file, each as its values joined by "|".
     Public Function Query(ByVal sql As String) As List(Of String)
         Dim rows As New List(Of String)
