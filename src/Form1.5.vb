@@ -392,7 +392,7 @@ Partial Public Class Form1
             cmd.CommandType = CommandType.Text
             dr1 = cmd.ExecuteReader(CommandBehavior.Default)
             While dr1.Read()
-                TreeView1.Nodes(i).Nodes.Add(New TreeNode(dr1("Entry_Title").ToString()))
+                TreeView1.Nodes(i).Nodes.Add(New TreeNode(dr1("Entry_Title").ToString()) With {.Tag = dr1("Entry_ID")})
             End While
             dr1.Close()
             i += 1
@@ -425,10 +425,10 @@ Partial Public Class Form1
             cn = New SqlCeConnection("Data Source= " & ApplicationLocation() & "\Ewallet.sdf;password=YOUR_DB_PASSWORD")
             cn.Open()
 
-            Dim Query As String = "SELECT * FROM Entry where Entry_Title=@title"
+            Dim Query As String = "SELECT * FROM Entry where Entry_ID=@id"
             cmd = New SqlCeCommand(Query, cn)
             cmd.CommandType = CommandType.Text
-            cmd.Parameters.AddWithValue("@title", TreeView1.SelectedNode.Text)
+            cmd.Parameters.AddWithValue("@id", TreeView1.SelectedNode.Tag)
             dr = cmd.ExecuteReader(CommandBehavior.Default)
             While dr.Read()
 
@@ -442,6 +442,7 @@ Partial Public Class Form1
                 lblSN.Text = dr("Entry_Notes")
             End While
             dr.Close()
+            cn.Close()
         End If
     End Sub
 
@@ -454,7 +455,7 @@ Partial Public Class Form1
 
     Private Sub btnUpd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpd.Click
         fillcombo(cmbUPCat)
-        getEntryTxt(TreeView1.SelectedNode.Text)
+        getEntry(TreeView1.SelectedNode.Tag)
         ShowPanel(pnlUpdate)
     End Sub
 

@@ -173,6 +173,13 @@ Public Class JobTests
             s.AddCategory("Mail")
             s.AddCategory("Bank")
             s.AddEntry("Visa", "jdoe", "pw1", "Bank", "card")
+            ' A second "Visa", in Mail: adding refuses a title that exists, renaming doesn't.
+            s.AddEntry("Gmail", "jane", "pw2", "Mail")
+            s.PlainView()
+            s.Form.lstView.Items(0).Focused = True
+            s.Form.mnuContextUpdate.PerformClick()
+            s.Form.txtUPTitle.Text = "Visa"
+            s.Form.bntUPEntry.PerformClick()
             s.Form.mnuTreeView.PerformClick()
             Dim nodes = s.Form.TreeView1.Nodes
             Assert.Equal({"Bank", "Mail"}, nodes.Cast(Of TreeNode)().Select(Function(n) n.Text))
@@ -180,6 +187,8 @@ Public Class JobTests
             s.Form.TreeView1.SelectedNode = nodes(0).Nodes(0)
             Assert.True(s.Form.pnlTV.Visible)
             Assert.Equal({"Visa", "jdoe", "pw1", "card"}, {s.Form.lblT.Text, s.Form.lblSU.Text, s.Form.lblSP.Text, s.Form.lblSN.Text})
+            s.Form.btnUpd.PerformClick()
+            Assert.Equal("jdoe", s.Form.txtUPUN.Text)
         End Using
     End Sub
 
