@@ -171,6 +171,7 @@ Partial Public Class Form1
             If dr.Read Then
                 MessageBox.Show("Category already exists.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                 txtCatName.Text = ""
+                dr.Close()
             Else
                 dr.Close()
                 strAdd = "INSERT INTO Category (Category_Name) values (@name)"
@@ -244,6 +245,7 @@ Partial Public Class Form1
 
             If dr.Read Then
                 MessageBox.Show("Category already exists.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+                dr.Close()
             Else
                 dr.Close()
                 strUp = "update Category set Category_Name =@name where Category_ID=@id"
@@ -420,7 +422,7 @@ Partial Public Class Form1
             'if all the required characters have been selected, check if all required types have been used
             If count = passlen Then
                 For i = 1 To passlen
-                    If Asc(Mid(newPass, i, 1)) > bigStart - 1 And Asc(Mid(newPass, i, 1)) < bigEnd And allowUcase Then bigCont = 1
+                    If Asc(Mid(newPass, i, 1)) > bigStart - 1 And Asc(Mid(newPass, i, 1)) < bigEnd + 1 And allowUcase Then bigCont = 1
                     If Asc(Mid(newPass, i, 1)) > smallStart - 1 And Asc(Mid(newPass, i, 1)) < smallEnd + 1 And allowLcase Then smallCont = 1
                     If Asc(Mid(newPass, i, 1)) > numStart - 1 And Asc(Mid(newPass, i, 1)) < numEnd + 1 And allowDigit Then numCont = 1
                     If Asc(Mid(newPass, i, 1)) > spStart - 1 And Asc(Mid(newPass, i, 1)) < spEnd + 1 And allowSpChar Then spCont = 1
@@ -474,7 +476,7 @@ Partial Public Class Form1
 
             If dr.Read Then
                 MessageBox.Show("Entry with this title already exists.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
-                txtCatName.Text = ""
+                txtTitle.Text = ""
             Else
                 dr.Close()
                 strAddEntry = "INSERT INTO Entry (Entry_Title, Entry_Username, Entry_Password, Entry_Category_Id, Entry_Notes) values (@title, @username, @password, @categoryId, @notes)"
