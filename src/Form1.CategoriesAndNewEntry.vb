@@ -5,10 +5,6 @@ Partial Public Class Form1
 
     Inherits System.Windows.Forms.Form
 
-#Region " Windows Form Designer generated code "
-
-#End Region
-
 #Region "add-category"
 
     Private Sub mnuAddCat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuAddCat.Click
