@@ -440,7 +440,7 @@ Partial Public Class Form1
     End Function
 
     Private Sub bntGenPass_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bntGenPass.Click
-        txtPassword = "txtPIN"
+        genPassTarget = "txtPIN"
         pnlGenPass1.Visible = True
         AccPass.Visible = True
     End Sub
@@ -501,10 +501,10 @@ Partial Public Class Form1
 
 #End Region
 
-#Region "Add entry: call GenPass panel"
+#Region "Update entry: call GenPass panel"
 
     Private Sub btn_UGenP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_UGenP.Click
-        txtPassword = "txtUPPass"
+        genPassTarget = "txtUPPass"
         pnlGenPass1.Visible = True
         AccPass.Visible = True
     End Sub

@@ -475,9 +475,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub AccPass_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AccPass.Click
-        If txtPassword = "txtPIN" Then
+        If genPassTarget = "txtPIN" Then
             txtPIN.Text = genPassword
-        ElseIf txtPassword = "txtUPPass" Then
+        ElseIf genPassTarget = "txtUPPass" Then
             txtUPPass.Text = genPassword
         End If
         NumericUpDown1.Value = 6

@@ -38,10 +38,10 @@ Partial Public Class Form1
     ''' </summary>
     Dim loading, loggedin, log_pass As Boolean
     ''' <summary>
-    ''' These strings start as Nothing, not as empty strings. txtPassword is a String field, not a
-    ''' TextBox like the other txt names, so it is separate from the txtPass control.
+    ''' These strings start as Nothing, not as empty strings. genPassTarget holds the name of the
+    ''' text box that takes the generated password.
     ''' </summary>
-    Dim hintAns, genPassword, txtPassword As String
+    Dim hintAns, genPassword, genPassTarget As String
     Dim entry_id As Integer
 #End Region
 
