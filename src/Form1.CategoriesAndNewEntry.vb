@@ -56,9 +56,9 @@ Partial Public Class Form1
             ComboToFill.ValueMember = "Category_ID"
             ComboToFill.Visible = True
         Catch exSQL As SqlCeException
-            MsgBox(exSQL.Message.ToString)
+            MsgBox(exSQL.Message)
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
         End Try
         loading = False
     End Sub
@@ -69,12 +69,9 @@ Partial Public Class Form1
 
     Private Function encode(ByVal key As String, ByVal msg As String)
 
-        Dim enc As String
         Dim tdes As New Simple3Des(key)
 
-        enc = tdes.EncryptData(msg)
-
-        encode = enc
+        Return tdes.EncryptData(msg)
 
     End Function
 
@@ -87,9 +84,7 @@ Partial Public Class Form1
         Dim tdes As New Simple3Des(key)
         Try
 
-            Dim plainTxt As String = tdes.DecryptData(cipherTxt)
-            decode = plainTxt
-            Return decode
+            Return tdes.DecryptData(cipherTxt)
         Catch ex As System.Security.Cryptography.CryptographicException
             MsgBox("The data could not be decrypted with the password.")
         End Try
@@ -148,7 +143,7 @@ Partial Public Class Form1
 #End Region
 
     Private Function ApplicationLocation() As String
-        Return System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().GetName().CodeBase.ToString())
+        Return System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().GetName().CodeBase)
     End Function
 
 #Region "Add category"

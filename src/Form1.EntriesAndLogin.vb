@@ -139,7 +139,7 @@ Partial Public Class Form1
         lstView.View = View.Details
         Dim i As Integer = 0
         While dr.Read()
-            id = CInt(dr(0).ToString())
+            id = CInt(dr(0))
             title_entry = dr(1).ToString()
             category = dr(2).ToString()
             u_name = decode("YOUR_KEY", dr(3).ToString())
@@ -434,7 +434,7 @@ Partial Public Class Form1
 
                 temp = dr("Entry_Title")
                 If Len(temp) > 26 Then
-                    temp = Strings.Left(CType(dr("Entry_Title"), String), 26) + "..."
+                    temp = Strings.Left(temp, 26) + "..."
                 End If
                 lblT.Text = temp
                 lblSU.Text = decode("YOUR_KEY", dr("Entry_Username"))
